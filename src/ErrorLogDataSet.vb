@@ -1,0 +1,2 @@
+Partial Class ErrorLogDataSet
+End Class
