@@ -78,7 +78,7 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
-    Public Sub SearchErrorLogMatchesDateComputerGroupingAndSourceNewestFirst()
+    Public Sub SearchErrorLogMatchesDateRangeComputerGroupingAndSourceNewestFirst()
         Dim ds As New ErrorLogDataSet()
         Dim earlier = AddError(ds, 3, "PC-SEARCH", "Laptop", #12/5/2026#)
         earlier.ErrorDt = New DateTimeOffset(2026, 12, 5, 10, 0, 0, TimeSpan.FromHours(5))
@@ -87,7 +87,9 @@ Public Class DatabaseTests
         AddError(ds, 3, "PC-SEARCH", "Server", #12/5/2026#)
         AddError(ds, 4, "PC-SEARCH", "Laptop", #12/5/2026#)
         AddError(ds, 3, "PC-OTHER", "Laptop", #12/5/2026#)
-        AddError(ds, 3, "PC-SEARCH", "Laptop", #12/6/2026#)
+        Dim nextDay = AddError(ds, 3, "PC-SEARCH", "Laptop", #12/6/2026 3:00:00 PM#)
+        AddError(ds, 3, "PC-SEARCH", "Laptop", #12/4/2026 11:00:00 PM#)
+        AddError(ds, 3, "PC-SEARCH", "Laptop", #12/7/2026#)
         ds.SaveErrorLogDataSet()
 
         Dim found = CType(New ErrorLogDataSet().GetSearchErrorLog("Clinic", "user", #12/5/2026#, #12/5/2026#, "PC-SEARCH", 3, "Laptop"), ErrorLogDataSet)
@@ -96,8 +98,8 @@ Public Class DatabaseTests
         Dim filled As New ErrorLogDataSet()
         filled.FillSearchErrorLog("Clinic", "user", #12/5/2026#, #12/5/2026#, "PC-SEARCH", 3, "Laptop")
         Assert.Equal({later.ID, earlier.ID}, filled.ErrorLog.Select(Function(r) r.ID))
-        filled.FillSearchErrorLog("Clinic", "user", #12/5/2026#, #12/6/2026#, "PC-SEARCH", 3, "Laptop")
-        Assert.Equal(0, filled.ErrorLog.Count)
+        filled.FillSearchErrorLog("Clinic", "user", #12/5/2026#, #12/6/2026 11:59:59 PM#, "PC-SEARCH", 3, "Laptop")
+        Assert.Equal({later.ID, earlier.ID, nextDay.ID}, filled.ErrorLog.Select(Function(r) r.ID))
     End Sub
 
     <Fact>

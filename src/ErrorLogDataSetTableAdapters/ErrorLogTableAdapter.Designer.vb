@@ -193,8 +193,8 @@ Namespace ErrorLogDataSetTableAdapters
             Me._commandCollection(1).Connection = Me.Connection
             Me._commandCollection(1).CommandText = "SELECT Computer, DBSource, DataGram, Description, ErrorDt, ErrorLogType, FFIDGrou"& _ 
                 "ping, Facility, ID, InsertDt, InsertStfpID, SessionID, Source, StackTrace, System"& _ 
-                "Name FROM ErrorLog WHERE (InsertDt = @insertDate) AND (Computer = @computer) AND"& _ 
-                " (FFIDGrouping = @ffidGrouping) AND (DBSource = @dbsource) AND (InsertDt = @endD"& _ 
+                "Name FROM ErrorLog WHERE (InsertDt >= @insertDate) AND (Computer = @computer) AND"& _ 
+                " (FFIDGrouping = @ffidGrouping) AND (DBSource = @dbsource) AND (InsertDt <= @endD"& _ 
                 "ate) ORDER BY ErrorDt DESC"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@insertDate", Global.System.Data.SqlDbType.DateTime, 8, Global.System.Data.ParameterDirection.Input, 0, 0, "InsertDt", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
